@@ -1,0 +1,2 @@
+Partial Class BizManParameterDS
+End Class

@@ -1,0 +1,5 @@
+Partial Class ITParameterDS
+    Partial Public Class InfoTechParameterDataTable
+    End Class
+
+End Class

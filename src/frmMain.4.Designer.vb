@@ -1,0 +1,62 @@
+Partial Class frmMain
+    Inherits System.Windows.Forms.Form
+
+    Friend WithEvents Label3 As System.Windows.Forms.Label
+    Friend WithEvents Label2 As System.Windows.Forms.Label
+    Friend WithEvents AlphaGradientPanel11 As BlueActivity.Controls.AlphaGradientPanel
+    Friend WithEvents AlphaGradientPanel10 As BlueActivity.Controls.AlphaGradientPanel
+    Friend WithEvents ColorWithAlpha21 As BlueActivity.Controls.ColorWithAlpha
+    Friend WithEvents ColorWithAlpha27 As BlueActivity.Controls.ColorWithAlpha
+    Friend WithEvents AlphaGradientPanel4 As BlueActivity.Controls.AlphaGradientPanel
+    Friend WithEvents ColorWithAlpha11 As BlueActivity.Controls.ColorWithAlpha
+    Friend WithEvents ColorWithAlpha18 As BlueActivity.Controls.ColorWithAlpha
+    Friend WithEvents ColorWithAlpha46 As BlueActivity.Controls.ColorWithAlpha
+    Friend WithEvents ColorWithAlpha51 As BlueActivity.Controls.ColorWithAlpha
+    Friend WithEvents Label4 As System.Windows.Forms.Label
+    Friend WithEvents ImageList4 As System.Windows.Forms.ImageList
+    Friend WithEvents AlphaGradientPanel12 As BlueActivity.Controls.AlphaGradientPanel
+    Friend WithEvents ColorWithAlpha57 As BlueActivity.Controls.ColorWithAlpha
+    Friend WithEvents ColorWithAlpha64 As BlueActivity.Controls.ColorWithAlpha
+    Friend WithEvents TabTutor As Dotnetrix.Controls.TabPageEX
+    Friend WithEvents AxPrincipleShockwave As AxShockwaveFlashObjects.AxShockwaveFlash
+    Friend WithEvents Button1 As System.Windows.Forms.Button
+    Friend WithEvents Button2 As System.Windows.Forms.Button
+    Friend WithEvents txtBoxDesc As System.Windows.Forms.TextBox
+    Friend WithEvents MnuItemSpaMX As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents rdoSpaMX As System.Windows.Forms.RadioButton
+    Friend WithEvents ToolToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents CaptureImageToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents FrenchToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents rdoFrench As System.Windows.Forms.RadioButton
+    Friend WithEvents PrinciplesToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents GlassButton4 As EnhancedGlassButton.GlassButton
+    Friend WithEvents GlassButton7 As EnhancedGlassButton.GlassButton
+    Friend WithEvents IdeaManagerToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents TabWizard As Dotnetrix.Controls.TabPageEX
+    Friend WithEvents AlphaGradientPanel14 As BlueActivity.Controls.AlphaGradientPanel
+    Friend WithEvents Label5 As System.Windows.Forms.Label
+    Friend WithEvents AlphaGradientPanel13 As BlueActivity.Controls.AlphaGradientPanel
+    Friend WithEvents flpShock3 As System.Windows.Forms.FlowLayoutPanel
+    Friend WithEvents TabControlEX1 As Dotnetrix.Controls.TabControlEX
+    Friend WithEvents TabPageEX1 As Dotnetrix.Controls.TabPageEX
+    Friend WithEvents TextBox1 As System.Windows.Forms.TextBox
+    Friend WithEvents TextBox2 As System.Windows.Forms.TextBox
+    Friend WithEvents TabPageEX2 As Dotnetrix.Controls.TabPageEX
+    Friend WithEvents AlphaGradientPanel21 As BlueActivity.Controls.AlphaGradientPanel
+    Friend WithEvents rdoWizIT As System.Windows.Forms.RadioButton
+    Friend WithEvents rdoWizBiz As System.Windows.Forms.RadioButton
+    Friend WithEvents rdoWizTech As System.Windows.Forms.RadioButton
+    Friend WithEvents AlphaGradientPanel22 As BlueActivity.Controls.AlphaGradientPanel
+    Friend WithEvents Label20 As System.Windows.Forms.Label
+    Friend WithEvents Panel3 As System.Windows.Forms.Panel
+    Friend WithEvents btnWizBig2 As MyXPButton.MyXPButton
+    Friend WithEvents btnWizBig1 As MyXPButton.MyXPButton
+    Friend WithEvents btnWizBig4 As MyXPButton.MyXPButton
+    Friend WithEvents btnWizBig3 As MyXPButton.MyXPButton
+    Friend WithEvents BtnWizBig5 As MyXPButton.MyXPButton
+    Friend WithEvents Button3 As System.Windows.Forms.Button
+    Friend WithEvents TextBox3 As System.Windows.Forms.TextBox
+    Friend WithEvents Button5 As System.Windows.Forms.Button
+    Friend WithEvents Button4 As System.Windows.Forms.Button
+
+End Class
