@@ -6,11 +6,6 @@ Partial Public Class frmMain
     'Declare the principle dataset and language variable
 
     ''' <summary>
-    ''' FlushMemory passes -1 for both sizes, which asks Windows to trim the process working set.
-    ''' </summary>
-    Private Declare Function SetProcessWorkingSetSize Lib "kernel32.dll" (ByVal process As IntPtr, ByVal minimumWorkingSetSize As Integer, ByVal maximumWorkingSetSize As Integer) As Integer
-
-    ''' <summary>
     ''' Returns the distinct principle IDs from every matrix cell pairing an xlist entry with a
     ''' ylist entry, sorted by descending score. xlist entries are matched against
     ''' Weight_Factor_Improving and ylist entries against Weight_Factor_Stopping. On any exception

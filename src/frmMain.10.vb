@@ -461,7 +461,7 @@ Partial Public Class frmMain
     ''' <summary>
     ''' The screen is captured so that oBackground is filled before frmPrintScreen is shown modally.
     ''' </summary>
-    Private Sub Button3_Click(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub Button3_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles ToolStripMenuItem6.Click
         Dim var As New frmPrintScreen
         CaptureScreen()
         var.ShowDialog()

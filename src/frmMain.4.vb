@@ -263,4 +263,133 @@ Partial Public Class frmMain
 
     End Sub
 
+    ''' <summary>
+    ''' Ranks a selection in which a parameter stands on both sides. frmWeightParameter has already
+    ''' filled principleArray, rankArray and weightArray for those parameters; the matrix cells of the
+    ''' remaining improving x worsening pairs are merged in as check_syntax5 merges them, and the
+    ''' principles are scored and sorted as the other check_syntax routines do.
+    ''' </summary>
+    Private Sub check_syntax4()
+        Try
+            scoreArray.Clear()
+            For Each MyKey As String In lstImproving.SelectedItems
+                For Each MyKey1 As String In lstStopping.SelectedItems
+                    If MyKey <> MyKey1 Then
+                        addMatrixCell(MyKey, MyKey1, principleArray, rankArray, weightArray, _
+                            FindWeight(Weight_Factor_Improving, weight_value_improving, MyKey) + FindWeight(Weight_Factor_Stopping, weight_value_stopping, MyKey1))
+                    End If
+                Next
+                If MnuItemSpecialPrinciples.Checked = True Then addSpecialPrinciples(MyKey)
+            Next
+            sortByScore(principleArray, rankArray, weightArray, scoreArray)
+            lblSuggestedPrinciples.Text = PrintValues(principleArray)
+            createShockwaves(principleArray)
+        Catch ex As Exception
+            MsgBox(ex.Message, MsgBoxStyle.Information, "Matrix+")
+        End Try
+    End Sub
+
+    ''' <summary>
+    ''' The wizard twin of check_syntax4, on the lists frmWeightParameterW has filled; returns the
+    ''' principles best first, or Nothing after an error message.
+    ''' </summary>
+    Private Function check_syntax4w(ByVal xlist As ArrayList, ByVal ylist As ArrayList) As ArrayList
+        Try
+            _scoreArray.Clear()
+            For Each x As String In xlist
+                For Each y As String In ylist
+                    If x <> y Then
+                        addMatrixCell(x, y, _principleArray, _rankArray, _weightArray, _
+                            FindWeight(_Weight_Factor_Improving, _weight_value_improving, x) + FindWeight(_Weight_Factor_Stopping, _weight_value_stopping, y))
+                    End If
+                Next
+            Next
+            sortByScore(_principleArray, _rankArray, _weightArray, _scoreArray)
+            Return New ArrayList(_principleArray)
+        Catch ex As Exception
+            MsgBox(ex.Message, MsgBoxStyle.Information, "Matrix+")
+        End Try
+    End Function
+
+    ''' <summary>
+    ''' The wizard twin of Weight_Principle for lists that share no parameter: check_syntax5w ranks them.
+    ''' </summary>
+    Private Function Weight_Principlew(ByVal xlist As ArrayList, ByVal ylist As ArrayList) As ArrayList
+        Return check_syntax5w(xlist, ylist)
+    End Function
+
+    ''' <summary>
+    ''' The weight the user gave a parameter (factors and values are parallel lists), or 10.
+    ''' </summary>
+    Private Function FindWeight(ByVal factors As ArrayList, ByVal values As ArrayList, ByVal parameter As String) As Integer
+        Dim i As Integer = factors.IndexOf(parameter)
+        If i >= 0 AndAlso i < values.Count Then Return values(i)
+        Return 10
+    End Function
+
+    ''' <summary>
+    ''' Looks up the matrix cell "improving,worsening" of the current domain and merges its principles
+    ''' into the parallel lists: 40 points for the first, 5 fewer for each next, 10 from the seventh on.
+    ''' </summary>
+    Private Sub addMatrixCell(ByVal improving As String, ByVal worsening As String, ByVal principles As ArrayList, ByVal ranks As ArrayList, ByVal weights As ArrayList, ByVal weight As Integer)
+        Dim cmd As OleDb.OleDbCommand = oledbConn.CreateCommand
+        Dim da As New OleDb.OleDbDataAdapter(cmd)
+        Dim ds As New DataSet
+        Dim cell As String = ""
+        oledbConn.Open()
+        Try
+            For Each parameter As String In New String() {improving, worsening}
+                cmd.CommandText = "SELECT ParameterID FROM " & tableName & " WHERE ParameterDesc" & language & "=?"
+                cmd.Parameters.Clear()
+                cmd.Parameters.AddWithValue("?", parameter)
+                ds.Clear()
+                da.Fill(ds)
+                cell &= If(cell = "", "", ",") & CType(ds.Tables(0).Rows(0).Item("ParameterID"), String)
+            Next
+            Dim column As String = "Principle" & Replace(Industry, "-", "")
+            cmd.CommandText = "SELECT " & column & " FROM Matrix WHERE CellNo=?"
+            cmd.Parameters.Clear()
+            cmd.Parameters.AddWithValue("?", cell)
+            Dim cells As New DataSet
+            da.Fill(cells)
+            Dim p As Integer = 0
+            For Each principle As String In Replace(CType(cells.Tables(0).Rows(0).Item(column), String), " ", "").Split(",")
+                Dim rank As Integer = Math.Max(40 - 5 * p, 10)
+                Dim c As Integer = principles.IndexOf(principle)
+                If c < 0 Then
+                    principles.Add(principle)
+                    ranks.Add(rank)
+                    weights.Add(weight)
+                Else
+                    ranks(c) += rank
+                    weights(c) += weight
+                End If
+                p += 1
+            Next
+        Finally
+            oledbConn.Close()
+        End Try
+    End Sub
+
+    ''' <summary>
+    ''' Scores each principle as rank x rounded log10(weight + 1) and orders the principles and scores
+    ''' by score, highest first; equal scores keep their order.
+    ''' </summary>
+    Private Sub sortByScore(ByVal principles As ArrayList, ByVal ranks As ArrayList, ByVal weights As ArrayList, ByVal scores As ArrayList)
+        scores.Clear()
+        For k As Integer = 0 To principles.Count - 1
+            Dim log_of_Ni As Integer = Math.Log10(weights(k) + 1)
+            scores.Add(CInt(ranks(k)) * log_of_Ni)
+        Next
+        Dim order As List(Of Integer) = Enumerable.Range(0, principles.Count).OrderByDescending(Function(k) CInt(scores(k))).ToList()
+        Dim sortedPrinciples As New ArrayList
+        Dim sortedScores As New ArrayList
+        For Each k As Integer In order
+            sortedPrinciples.Add(principles(k))
+            sortedScores.Add(scores(k))
+        Next
+        principles.Clear() : principles.AddRange(sortedPrinciples)
+        scores.Clear() : scores.AddRange(sortedScores)
+    End Sub
+
 End Class

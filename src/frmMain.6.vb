@@ -259,11 +259,10 @@ Partial Public Class frmMain
       '*********************bubble sort to sort principles with the higest score************************
       Dim temp As Integer
       Dim temp_text As String
-      Dim i As Integer
       ' Each pass moves the largest remaining score to position i, and the displaced value is
       ' reinserted at i+1, so the others keep their relative order. Trace: 10, 40, 30 becomes 40,
       ' 10, 30 and then 40, 30, 10.
-      For i = 0 To scoreArray.Count - 1
+      For i As Integer = 0 To scoreArray.Count - 1
         For j As Integer = i + 1 To scoreArray.Count - 1
           If scoreArray.Item(i) < scoreArray.Item(j) Then
             temp = scoreArray.Item(i)

@@ -43,6 +43,16 @@ Namespace My
                 Return defaultInstance
             End Get
         End Property
+        
+        <Global.System.Configuration.ApplicationScopedSettingAttribute(),  _
+         Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.Configuration.SpecialSettingAttribute(Global.System.Configuration.SpecialSetting.ConnectionString),  _
+         Global.System.Configuration.DefaultSettingValueAttribute("Provider=Microsoft.Jet.OLEDB.4.0;Data Source=|DataDirectory|\db\matrixPlusDotNetDB.mdb;Jet OLEDB:Database Password=<database-password>")>  _
+        Public ReadOnly Property matrixDBConn() As String
+            Get
+                Return CType(Me("matrixDBConn"),String)
+            End Get
+        End Property
     End Class
 End Namespace
 
