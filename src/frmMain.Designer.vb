@@ -2950,7 +2950,7 @@ Partial Class frmMain
         '
         'ToolTip1
         '
-        Me.ToolTip1.BackColor = System.Drawing.Color.Transparent
+        Me.ToolTip1.BackColor = System.Drawing.SystemColors.Info
         '
         'GlassButton4
         '

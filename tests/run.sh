@@ -4,7 +4,7 @@
 # db and resource folders there, as it finds them beside its exe.
 set -euo pipefail
 cd "$(dirname "$0")/.."
-dotnet build tests/MatrixV3.Tests/MatrixV3.Tests.vbproj -nologo -v q
+dotnet build tests/MatrixV3.Tests/MatrixV3.Tests.vbproj -nologo -v q -clp:ErrorsOnly
 out=tests/MatrixV3.Tests/bin/Debug/net48
 cp ~/.nuget/packages/xunit.runner.console/2.9.3/tools/net48/xunit.* "$out/"
 cd "$out"

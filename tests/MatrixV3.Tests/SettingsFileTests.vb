@@ -9,15 +9,15 @@ Public Class SettingsFileTests
         settingsFile = Path.Combine(folder, "settings.mts")
         Try
             setupSettingsFile()
-            Assert.Equal("", MatrixModule1.GetSetting("language"))
-            Assert.Equal("true", MatrixModule1.GetSetting("languageAlwaysShow"))
-            Assert.Null(MatrixModule1.GetSetting("missing"))
+            Assert.Equal("", GetSetting("language"))
+            Assert.Equal("true", GetSetting("languageAlwaysShow"))
+            Assert.Null(GetSetting("missing"))
 
-            MatrixModule1.SaveSetting("language", "GER")
-            MatrixModule1.SaveSetting("newKey", "1")
+            SaveSetting("language", "GER")
+            SaveSetting("newKey", "1")
             setupSettingsFile() ' an existing file is left as it is
-            Assert.Equal("GER", MatrixModule1.GetSetting("language"))
-            Assert.Equal("1", MatrixModule1.GetSetting("newKey"))
+            Assert.Equal("GER", GetSetting("language"))
+            Assert.Equal("1", GetSetting("newKey"))
         Finally
             settingsFile = original
             Directory.Delete(folder, True)
