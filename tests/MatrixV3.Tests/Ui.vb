@@ -1,0 +1,104 @@
+Imports System.Reflection
+
+''' <summary>
+''' The main window as the program opens it once the licence check has passed: FrmActivation leaves
+''' lock False and LoadCheck True behind an accepted unlock code and a chosen language.
+''' </summary>
+Friend Module App
+    Private window As frmMain
+
+    Public ReadOnly Property Main As frmMain
+        Get
+            If window Is Nothing Then
+                lock = False
+                LoadCheck = True
+                window = Matrix_V3.My.MyProject.Forms.frmMain
+                window.Show()
+                Application.DoEvents()
+            End If
+            Return window
+        End Get
+    End Property
+
+    ''' <summary>Raises one of a control's events, such as "OnMouseHover", the way the window system does.</summary>
+    Public Sub Raise(ByVal target As Control, ByVal method As String, ByVal args As EventArgs)
+        target.GetType().GetMethod(method, BindingFlags.Instance Or BindingFlags.NonPublic).Invoke(target, New Object() {args})
+    End Sub
+
+    Public Function Texts(ByVal list As ListBox) As List(Of String)
+        Return list.Items.Cast(Of Object).Select(Function(o) o.ToString()).ToList()
+    End Function
+
+    ''' <summary>Selects the listed items, and only them.</summary>
+    Public Sub SelectItems(ByVal list As ListBox, ParamArray items() As String)
+        list.ClearSelected()
+        For Each item As String In items
+            list.SelectedIndex = list.Items.IndexOf(item)
+        Next
+    End Sub
+End Module
+
+''' <summary>
+''' Answers the modal windows the program opens while a test runs, from a timer on the test's
+''' thread: message boxes get Reply (or OK), file dialogs get FileName, and a window of a type in
+''' OnShown is handed to its action. The texts of the message boxes are kept in Messages.
+''' </summary>
+Friend Class Dialogs
+    Implements IDisposable
+
+    Public ReadOnly Messages As New List(Of String)
+    Public ReadOnly OnShown As New Dictionary(Of Type, Action(Of Form))
+    Public Reply As DialogResult = DialogResult.No
+    Public FileName As String
+    Private ReadOnly handled As New HashSet(Of Form)
+    Private WithEvents poll As New Timer With {.Interval = 100}
+
+    Public Sub New()
+        poll.Start()
+    End Sub
+
+    Private Sub poll_Tick(ByVal sender As Object, ByVal e As EventArgs) Handles poll.Tick
+        For Each shown As Form In Application.OpenForms.Cast(Of Form).ToList()
+            If Not shown.Visible OrElse handled.Contains(shown) Then Continue For
+            Dim kind As Type = shown.GetType()
+            If kind.Name = "MessageBoxForm" Then
+                handled.Add(shown)
+                Messages.Add(CStr(Field(shown, "msgbox_text")))
+                Dim buttons As MessageBoxButtons = CType(Field(shown, "msgbox_buttons"), MessageBoxButtons)
+                shown.DialogResult = If(buttons = MessageBoxButtons.OK, DialogResult.OK, Reply)
+            ElseIf OnShown.ContainsKey(kind) Then
+                handled.Add(shown)
+                OnShown(kind)(shown)
+            ElseIf FileName IsNot Nothing AndAlso FileDialogParts(shown) IsNot Nothing Then
+                handled.Add(shown)
+                Dim parts As Tuple(Of ComboBox, Button) = FileDialogParts(shown)
+                parts.Item1.Text = FileName
+                parts.Item2.PerformClick()
+            End If
+        Next
+    End Sub
+
+    Private Shared Function Field(ByVal target As Object, ByVal name As String) As Object
+        Return target.GetType().GetField(name, BindingFlags.Instance Or BindingFlags.NonPublic).GetValue(target)
+    End Function
+
+    ''' <summary>The file name box and the Open / Save button of a file dialog's window.</summary>
+    Private Shared Function FileDialogParts(ByVal shown As Form) As Tuple(Of ComboBox, Button)
+        Dim all As New List(Of Control)
+        Dim pending As New Stack(Of Control)({shown})
+        While pending.Count > 0
+            For Each child As Control In pending.Pop().Controls
+                all.Add(child)
+                pending.Push(child)
+            Next
+        End While
+        Dim box As ComboBox = all.OfType(Of ComboBox).FirstOrDefault(Function(c) c.DropDownStyle = ComboBoxStyle.DropDown AndAlso c.GetType() Is GetType(ComboBox))
+        Dim confirm As Button = all.OfType(Of Button).FirstOrDefault(Function(b) b.Text.Replace("&", "") = "Save" OrElse b.Text.Replace("&", "") = "Open")
+        If box Is Nothing OrElse confirm Is Nothing Then Return Nothing
+        Return Tuple.Create(box, confirm)
+    End Function
+
+    Public Sub Dispose() Implements IDisposable.Dispose
+        poll.Dispose()
+    End Sub
+End Class
