@@ -41,7 +41,7 @@ End Module
 ''' <summary>
 ''' Answers the modal windows the program opens while a test runs, from a timer on the test's
 ''' thread: message boxes get Reply (or OK), file dialogs get FileName, and a window of a type in
-''' OnShown is handed to its action. The texts of the message boxes are kept in Messages.
+''' OnShown is handed to its action, which runs in that window's message loop. The texts of the message boxes are kept in Messages.
 ''' </summary>
 Friend Class Dialogs
     Implements IDisposable
@@ -68,12 +68,13 @@ Friend Class Dialogs
                 shown.DialogResult = If(buttons = MessageBoxButtons.OK, DialogResult.OK, Reply)
             ElseIf OnShown.ContainsKey(kind) Then
                 handled.Add(shown)
-                OnShown(kind)(shown)
+                Dim act As Action(Of Form) = OnShown(kind)
+                shown.BeginInvoke(New MethodInvoker(Sub() act(shown)))
             ElseIf FileName IsNot Nothing AndAlso FileDialogParts(shown) IsNot Nothing Then
                 handled.Add(shown)
                 Dim parts As Tuple(Of ComboBox, Button) = FileDialogParts(shown)
                 parts.Item1.Text = FileName
-                parts.Item2.PerformClick()
+                shown.BeginInvoke(New MethodInvoker(AddressOf parts.Item2.PerformClick))
             End If
         Next
     End Sub
@@ -102,3 +103,19 @@ Friend Class Dialogs
         poll.Dispose()
     End Sub
 End Class
+
+''' <summary>Reads the shipped database beside the tests, to know what the rankings must show.</summary>
+Friend Module Db
+    Public Function Value(ByVal sql As String) As String
+        Using connection As New Mono.Data.Sqlite.SqliteConnection("Data Source=" & Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "db", "matrixPlusDotNetDB.mdb"))
+            connection.Open()
+            Using command As New Mono.Data.Sqlite.SqliteCommand(sql, connection)
+                Return Convert.ToString(command.ExecuteScalar())
+            End Using
+        End Using
+    End Function
+
+    Public Function Cell(ByVal cellNo As String, Optional ByVal column As String = "Principle") As String
+        Return Value("SELECT " & column & " FROM Matrix WHERE CellNo='" & cellNo & "'")
+    End Function
+End Module
