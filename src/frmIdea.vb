@@ -399,6 +399,7 @@ Public Class frmIdea
         Public Overrides Function BindToType(ByVal assemblyName As String, ByVal typeName As String) As Type
             If typeName = GetType(DataTable).FullName Then Return GetType(DataTable)
             If typeName = GetType(System.Data.SerializationFormat).FullName Then Return GetType(System.Data.SerializationFormat)
+            If typeName = GetType(Version).FullName Then Return GetType(Version)
             Throw New SerializationException("Unexpected type in idea file: " & typeName)
         End Function
     End Class

@@ -61,13 +61,15 @@ Partial Public Class frmMain
                 ' fileName is a form-level field, so after a save it holds the path of the last
                 ' case written; MnuItemOpen sets the same field.
                 fileName = saveDialog.FileName
+                intImproving = getProvList().TrimEnd(","c)
+                intStopping = getStopList().TrimEnd(","c)
 
                 If lstStopping.SelectedItems.Count > 0 And lstImproving.SelectedItems.Count = 0 Then
-                    sPrinciples = Industry & "|" & intStopping & "|" & intImproving & "|"
+                    sPrinciples = Industry & "|" & intImproving & "|" & intStopping & "|"
                 ElseIf lstStopping.SelectedItems.Count > 0 And lstImproving.SelectedItems.Count > 0 Then
-                    sPrinciples = Industry & "|" & intStopping & "|" & intImproving & "|"
+                    sPrinciples = Industry & "|" & intImproving & "|" & intStopping & "|"
                 ElseIf lstImproving.SelectedItems.Count > 0 And lstStopping.SelectedItems.Count = 0 Then
-                    sPrinciples = Industry & "|" & intStopping & "|" & intImproving & "|"
+                    sPrinciples = Industry & "|" & intImproving & "|" & intStopping & "|"
                 Else
                     ' With nothing selected in either list, both selection fields are written
                     ' empty, giving a line such as "-BM|||".

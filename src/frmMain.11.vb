@@ -209,14 +209,14 @@ Partial Public Class frmMain
                 ' industry, which has its own table only for the other languages.
                 Case "CHI"
                     dcSql = "SELECT ParameterDescCHI FROM Parameter where ParameterID= " & Num
-                    paramarraylist = RetrieveParam(dcSql)
+                    paramarraylist.AddRange(RetrieveParam(dcSql))
                 Case Else
                     If (industries = "Biz") Then
                         dcSql = "SELECT ParameterDesc FROM BizManParameter where ParameterID= " & Num
-                        paramarraylist = RetrieveParam(dcSql)
+                        paramarraylist.AddRange(RetrieveParam(dcSql))
                     Else
                         dcSql = "SELECT ParameterDesc FROM Parameter where ParameterID= " & Num
-                        paramarraylist = RetrieveParam(dcSql)
+                        paramarraylist.AddRange(RetrieveParam(dcSql))
                     End If
 
             End Select
@@ -275,19 +275,19 @@ Partial Public Class frmMain
                 End If
             Next
             Dim str1 As String
+            ListBox3.Items.Clear()
             For Each str1 In searchresult(Me.txtBoxSearch.Text, "Technical", language)
-                ListBox3.Items.Clear()
                 ListBox3.Items.Add(str1)
             Next
 
             Dim str2 As String
+            ListBox1.Items.Clear()
             For Each str2 In searchresult(Me.txtBoxSearch.Text, "Biz", language)
-                ListBox1.Items.Clear()
                 ListBox1.Items.Add(str2)
             Next
             Dim str3 As String
+            ListBox2.Items.Clear()
             For Each str3 In searchresult(Me.txtBoxSearch.Text, "IT", language)
-                ListBox2.Items.Clear()
                 ListBox2.Items.Add(str3)
             Next
 

@@ -12,6 +12,7 @@ Partial Public Class frmMain
     Public Sub openDetail(ByVal url As String, ByVal principleID As String)
         Dim DS As New System.Data.DataSet()
         Dim DA As New System.Data.OleDb.OleDbDataAdapter()
+        MatrixModule1.principleIDhelp = principleID
         Tab2.SelectedIndex = 2
         webBrowserInformation.Navigate(url)
         oledbConn.Open()

@@ -6,6 +6,38 @@ Imports System.Reflection
 ''' </summary>
 Friend Module App
     Private window As frmMain
+    Private marshal As Control
+
+    ''' <summary>
+    ''' Runs a test on the one thread that makes and drives all the program's windows, as the
+    ''' program has one window thread; a failure is thrown again on the test's own thread.
+    ''' </summary>
+    Public Sub OnUi(ByVal body As Action)
+        If marshal Is Nothing Then
+            Dim ready As New Threading.ManualResetEvent(False)
+            Dim windowThread As New Threading.Thread(
+                Sub()
+                    marshal = New Control()
+                    marshal.CreateControl()
+                    ready.Set()
+                    Application.Run()
+                End Sub)
+            windowThread.SetApartmentState(Threading.ApartmentState.STA)
+            windowThread.IsBackground = True
+            windowThread.Start()
+            ready.WaitOne()
+        End If
+        Dim failure As Exception = Nothing
+        marshal.Invoke(New MethodInvoker(
+            Sub()
+                Try
+                    body()
+                Catch ex As Exception
+                    failure = ex
+                End Try
+            End Sub))
+        If failure IsNot Nothing Then Runtime.ExceptionServices.ExceptionDispatchInfo.Capture(failure).Throw()
+    End Sub
 
     Public ReadOnly Property Main As frmMain
         Get
@@ -25,6 +57,21 @@ Friend Module App
         target.GetType().GetMethod(method, BindingFlags.Instance Or BindingFlags.NonPublic).Invoke(target, New Object() {args})
     End Sub
 
+    ''' <summary>Lets the window system work until the condition holds, five seconds at the most.</summary>
+    Public Sub WaitFor(ByVal condition As Func(Of Boolean))
+        Dim until As Date = Date.Now.AddSeconds(5)
+        While Not condition() AndAlso Date.Now < until
+            Application.DoEvents()
+            Threading.Thread.Sleep(20)
+        End While
+    End Sub
+
+    ''' <summary>Brings a window to the front and waits until the window manager has made it the active one.</summary>
+    Public Sub Activated(ByVal window As Form)
+        window.Activate()
+        WaitFor(Function() Form.ActiveForm Is window)
+    End Sub
+
     Public Function Texts(ByVal list As ListBox) As List(Of String)
         Return list.Items.Cast(Of Object).Select(Function(o) o.ToString()).ToList()
     End Function
@@ -40,7 +87,8 @@ End Module
 
 ''' <summary>
 ''' Answers the modal windows the program opens while a test runs, from a timer on the test's
-''' thread: message boxes get Reply (or OK), file dialogs get FileName, and a window of a type in
+''' thread: message boxes get Reply (or OK), file dialogs get FileName (or Cancel, as other common
+''' dialogs do), and a window of a type in
 ''' OnShown is handed to its action, which runs in that window's message loop. The texts of the message boxes are kept in Messages.
 ''' </summary>
 Friend Class Dialogs
@@ -70,11 +118,15 @@ Friend Class Dialogs
                 handled.Add(shown)
                 Dim act As Action(Of Form) = OnShown(kind)
                 shown.BeginInvoke(New MethodInvoker(Sub() act(shown)))
-            ElseIf FileName IsNot Nothing AndAlso FileDialogParts(shown) IsNot Nothing Then
+            ElseIf kind.Name = "DialogForm" Then
                 handled.Add(shown)
                 Dim parts As Tuple(Of ComboBox, Button) = FileDialogParts(shown)
-                parts.Item1.Text = FileName
-                shown.BeginInvoke(New MethodInvoker(AddressOf parts.Item2.PerformClick))
+                If FileName Is Nothing OrElse parts Is Nothing Then
+                    shown.DialogResult = DialogResult.Cancel
+                Else
+                    parts.Item1.Text = FileName
+                    shown.BeginInvoke(New MethodInvoker(AddressOf parts.Item2.PerformClick))
+                End If
             End If
         Next
     End Sub
