@@ -65,7 +65,9 @@ Public Class StartTests
                         Dim screen As FrmActivation = Activation(dialogs)
                         screen.btnNext.PerformClick()
                         Assert.True(screen.Panel4.Visible)
-                        screen.TxtEnter.Text = "some code"
+                        Clipboard.SetText("some code")
+                        screen.btnPaste.PerformClick()
+                        Assert.Equal("some code", screen.TxtEnter.Text)
                         screen.btnUnlock.PerformClick()
                         Assert.Empty(dialogs.Messages)
                         Assert.Equal("some code", screen.TxtEnter.Text)

@@ -31,6 +31,7 @@ Friend Module App
         marshal.Invoke(New MethodInvoker(
             Sub()
                 Try
+                    If window IsNot Nothing Then Restore()
                     body()
                 Catch ex As Exception
                     failure = ex
@@ -51,6 +52,17 @@ Friend Module App
             Return window
         End Get
     End Property
+
+    ''' <summary>Puts the main window back as it opens: English, the technical domain on both pages, nothing selected.</summary>
+    Private Sub Restore()
+        If language <> "" Then window.MnuItemEnglish.PerformClick()
+        window.Tab2.SelectedIndex = 1
+        Application.DoEvents()
+        window.rdoWizTech.PerformClick()
+        window.Tab2.SelectedIndex = 0
+        Application.DoEvents()
+        window.rdoTechnical.PerformClick()
+    End Sub
 
     ''' <summary>Raises one of a control's events, such as "OnMouseHover", the way the window system does.</summary>
     Public Sub Raise(ByVal target As Control, ByVal method As String, ByVal args As EventArgs)
