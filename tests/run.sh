@@ -8,4 +8,6 @@ dotnet build tests/MatrixV3.Tests/MatrixV3.Tests.vbproj -nologo -v q -clp:Errors
 out=tests/MatrixV3.Tests/bin/Debug/net48
 cp ~/.nuget/packages/xunit.runner.console/2.9.3/tools/net48/xunit.* "$out/"
 cd "$out"
-MONO_IOMAP=all mono xunit.console.exe MatrixV3.Tests.dll -noappdomain -parallel none "$@"
+# the tests end their window thread themselves; should a window still wait for an answer, the run
+# ends after ten minutes all the same
+MONO_IOMAP=all timeout -k 10 600 mono xunit.console.exe MatrixV3.Tests.dll -noappdomain -parallel none "$@"

@@ -1,4 +1,5 @@
 ''' <summary>The windows come up laid out and labelled from their resources.</summary>
+<Collection("Window thread")>
 Public Class FormsTests
 
     <Fact>

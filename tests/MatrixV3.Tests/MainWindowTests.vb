@@ -1,4 +1,5 @@
 ''' <summary>The jobs of the main window, each from its menu item, button or list as a user reaches it.</summary>
+<Collection("Window thread")>
 Public Class MainWindowTests
 
     Private Shared Sub Page(ByVal index As Integer)

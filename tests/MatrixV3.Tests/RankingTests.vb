@@ -1,4 +1,5 @@
 ''' <summary>Process on the Matrix page: the ranked principles for each kind of selection.</summary>
+<Collection("Window thread")>
 Public Class RankingTests
 
     Private Shared Function Process(ByVal improving() As String, ByVal worsening() As String, Optional ByVal dialogs As Dialogs = Nothing) As String

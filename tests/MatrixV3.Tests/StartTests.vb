@@ -1,4 +1,5 @@
 ''' <summary>The start as a user meets it: the activation screen, with the licence check in force.</summary>
+<Collection("Window thread")>
 Public Class StartTests
 
     Private Shared Function Activation(ByVal dialogs As Dialogs) As FrmActivation

@@ -7,6 +7,7 @@ Imports System.Reflection
 Friend Module App
     Private window As frmMain
     Private marshal As Control
+    Private windowThread As Threading.Thread
 
     ''' <summary>
     ''' Runs a test on the one thread that makes and drives all the program's windows, as the
@@ -15,7 +16,7 @@ Friend Module App
     Public Sub OnUi(ByVal body As Action)
         If marshal Is Nothing Then
             Dim ready As New Threading.ManualResetEvent(False)
-            Dim windowThread As New Threading.Thread(
+            windowThread = New Threading.Thread(
                 Sub()
                     marshal = New Control()
                     marshal.CreateControl()
@@ -38,6 +39,24 @@ Friend Module App
                 End Try
             End Sub))
         If failure IsNot Nothing Then Runtime.ExceptionServices.ExceptionDispatchInfo.Capture(failure).Throw()
+    End Sub
+
+    ''' <summary>
+    ''' Ends the window thread before the runner ends, so that nothing is left to close at process
+    ''' exit: the open windows are disposed, which asks nothing, and the thread leaves its message loop.
+    ''' </summary>
+    Public Sub Quit()
+        If marshal Is Nothing Then Return
+        marshal.Invoke(New MethodInvoker(
+            Sub()
+                For Each open As Form In Application.OpenForms.Cast(Of Form).ToList()
+                    open.Dispose()
+                Next
+                window = Nothing
+                Application.ExitThread()
+            End Sub))
+        windowThread.Join()
+        marshal = Nothing
     End Sub
 
     Public ReadOnly Property Main As frmMain
@@ -96,6 +115,16 @@ Friend Module App
         Next
     End Sub
 End Module
+
+''' <summary>The tests that drive windows share the one window thread, which ends when they are all done.</summary>
+<CollectionDefinition("Window thread")>
+Public Class WindowThread
+    Implements ICollectionFixture(Of WindowThread), IDisposable
+
+    Public Sub Dispose() Implements IDisposable.Dispose
+        Quit()
+    End Sub
+End Class
 
 ''' <summary>
 ''' Answers the modal windows the program opens while a test runs, from a timer on the test's

@@ -1,4 +1,5 @@
 ''' <summary>The Wizard page: five lists, their pairings and the principles ranked for each.</summary>
+<Collection("Window thread")>
 Public Class WizardTests
 
     Private Shared Function Lists() As ListBox()
