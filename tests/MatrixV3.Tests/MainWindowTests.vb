@@ -100,11 +100,13 @@ Public Class MainWindowTests
                     Main.MnuItemGerman.PerformClick()
                     Assert.Equal("Gewicht des bewegten Objekts", Texts(Main.lstImproving)(0))
                     Assert.Equal({Main.MnuItemGerman}, Main.MnuItemLanguage.DropDownItems.Cast(Of ToolStripMenuItem).Where(Function(m) m.Checked).ToArray())
+                    Assert.Equal({"&Datei", "Assistent"}, {Main.MnuItemFile.Text, Main.TabWizard.Text})
                     SelectItems(Main.lstImproving, "Geschwindigkeit")
                     Main.GlassButton1.PerformClick()
                     Dim first As shockbutton = CType(Main.flpShock.Controls(0), shockbutton)
                     Dim id As String = Lines(Main.lblSuggestedPrinciples.Text)(0)
                     Assert.Equal(id & " - " & Db.Value("SELECT PrincipleNameTechGER FROM Principles WHERE PrincipleID=" & id), first.lblPrincipleName.Text)
+                    Assert.True(File.Exists(first.helpFile))
 
                     Page(3)
                     Main.rdoFrench.PerformClick()
@@ -115,6 +117,7 @@ Public Class MainWindowTests
                     Main.MnuItemEnglish.PerformClick()
                 End Try
                 Assert.Equal("Weight of moving object", Texts(Main.lstImproving)(0))
+                Assert.Equal({"&File", "Wizard"}, {Main.MnuItemFile.Text, Main.TabWizard.Text})
             End Sub)
     End Sub
 
