@@ -568,13 +568,14 @@ Partial Public Class frmMain
 
     ''' <summary>
     ''' Switches the data language to Chinese. With suffix "CHI", getDesc reads ParameterDescCHI.
-    ''' This handler sets neither parameterLanguage nor the UI culture, so both keep their previous
-    ''' values. Both lists are set to an 8-point font before they are emptied, the session is reset,
+    ''' It applies the UI culture "zh-CHS" as the start does; parameterLanguage is not set and keeps
+    ''' its previous value. Both lists are set to an 8-point font before they are emptied, the session is reset,
     ''' and the lists are refilled through the numeric sort handler.
     ''' </summary>
     Private Sub MnuItemChinese_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MnuItemChinese.Click
         Try
             language = "CHI"
+            ApplyLocale("zh-CHS")
             markLanguage(sender)
             lstImproving.Items.Clear()
             lstStopping.Items.Clear()
