@@ -569,8 +569,8 @@ Partial Public Class frmMain
     ''' <summary>
     ''' Switches the data language to Chinese. With suffix "CHI", getDesc reads ParameterDescCHI.
     ''' It applies the UI culture "zh-CHS" as the start does; parameterLanguage is not set and keeps
-    ''' its previous value. Both lists are set to an 8-point font before they are emptied, the session is reset,
-    ''' and the lists are refilled through the numeric sort handler.
+    ''' its previous value. Both lists are set to an 8-point font before they are emptied, the
+    ''' session is reset, and the lists are refilled through the numeric sort handler.
     ''' </summary>
     Private Sub MnuItemChinese_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MnuItemChinese.Click
         Try
