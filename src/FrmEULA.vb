@@ -50,10 +50,10 @@ Public Class FrmEULA
                 yPos = (topMargin + (count * printFont.GetHeight(e.Graphics)))
                 e.Graphics.DrawString(line, printFont, brush, leftMargin, yPos, New StringFormat())
                 count += 1
-                line = reader.ReadLine()
+                If count < linesPerPage Then line = reader.ReadLine()
             End While
             ' Leftover text makes PrintDocument raise PrintPage again for the next page.
-            If Nothing IsNot line Then
+            If reader.Peek() <> -1 Then
                 e.HasMorePages = True
             Else
                 e.HasMorePages = False
