@@ -284,6 +284,9 @@ Partial Public Class frmMain
             ' The IDs are still strings, in best-first order.
             Return combined_principle
         Catch ex As Exception
+            If oledbConn.State <> ConnectionState.Closed Then
+                oledbConn.Close()
+            End If
             ' Execution falls out of the Function after this message, so callers receive Nothing.
             MsgBox(ex.Message, MsgBoxStyle.Information, "Matrix+")
         End Try
