@@ -23,6 +23,7 @@ Public Class MyFlashButton
     'of the control clicked i.e. if it is a flash button then mine is called myflashButton
     Public Sub New(ByVal ctrl As Control)
 
+        Me.ctrl = ctrl
         Me.AssignHandle(ctrl.Handle)
 
     End Sub
