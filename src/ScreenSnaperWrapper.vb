@@ -91,7 +91,9 @@ Public Class ScreenSnaperWrapper
 		Try
 
 			' Put the captured image into the system Clipboard.
-			Clipboard.SetDataObject(Image.FromHbitmap(hBitmap), True)
+			Using img As Image = Image.FromHbitmap(hBitmap)
+				Clipboard.SetDataObject(img, True)
+			End Using
 
 		Catch ex As Exception
 			bResult = False
@@ -124,7 +126,9 @@ Public Class ScreenSnaperWrapper
 			' from the chosen name's extension, not from the selected filter.
 			If (dfDialog.ShowDialog() = DialogResult.OK) Then
 				' Save the captured image to file...
-				Image.FromHbitmap(hBitmap).Save(dfDialog.FileName, GetImageFormat(dfDialog.FileName))
+				Using img As Image = Image.FromHbitmap(hBitmap)
+					img.Save(dfDialog.FileName, GetImageFormat(dfDialog.FileName))
+				End Using
 			Else
 				bResult = False
 			End If
