@@ -101,8 +101,16 @@ Public Class frmCapture
             End With
 
             If (svaImage.ShowDialog() = Windows.Forms.DialogResult.OK) Then
-                Image.FromHbitmap(hBitmap).Save(svaImage.FileName, _
-                    GetImageFormat(svaImage.FileName))
+                Using imgSnap As Image = Image.FromHbitmap(hBitmap)
+                    Dim ifSave As System.Drawing.Imaging.ImageFormat = GetImageFormat(svaImage.FileName)
+                    If (ifSave.Equals(System.Drawing.Imaging.ImageFormat.Emf) OrElse _
+                        ifSave.Equals(System.Drawing.Imaging.ImageFormat.Wmf)) Then
+                        SaveMetafile(imgSnap, svaImage.FileName, _
+                            ifSave.Equals(System.Drawing.Imaging.ImageFormat.Wmf))
+                    Else
+                        imgSnap.Save(svaImage.FileName, ifSave)
+                    End If
+                End Using
             Else
                 bRet = False
             End If
@@ -119,6 +127,42 @@ Public Class frmCapture
 
         Return bRet
     End Function
+    Private Declare Function GdipEmfToWmfBits Lib "gdiplus.dll" (ByVal hEmf As IntPtr, _
+        ByVal cbData16 As UInteger, ByVal pData16 As Byte(), ByVal iMapMode As Integer, _
+        ByVal eFlags As Integer) As UInteger
+    Private Declare Function DeleteEnhMetaFile Lib "gdi32.dll" (ByVal hemf As IntPtr) As Boolean
+    Private Sub SaveMetafile(ByVal img As Image, ByVal FileName As String, ByVal bWmf As Boolean)
+        Using gRef As Graphics = Graphics.FromImage(img)
+            Dim hdc As IntPtr = gRef.GetHdc()
+            Try
+                Using ms As New MemoryStream()
+                    Using mf As New System.Drawing.Imaging.Metafile(ms, hdc, _
+                        New RectangleF(0, 0, img.Width, img.Height), _
+                        System.Drawing.Imaging.MetafileFrameUnit.Pixel, _
+                        System.Drawing.Imaging.EmfType.EmfOnly)
+                        Using gMf As Graphics = Graphics.FromImage(mf)
+                            gMf.DrawImage(img, 0, 0, img.Width, img.Height)
+                        End Using
+                        If bWmf Then
+                            ' 8 = MM_ANISOTROPIC, 2 = include the placeable header.
+                            Dim hEmf As IntPtr = mf.GetHenhmetafile()
+                            Try
+                                Dim cb As UInteger = GdipEmfToWmfBits(hEmf, 0UI, Nothing, 8, 2)
+                                Dim buf(CInt(cb) - 1) As Byte
+                                GdipEmfToWmfBits(hEmf, cb, buf, 8, 2)
+                                File.WriteAllBytes(FileName, buf)
+                            Finally
+                                DeleteEnhMetaFile(hEmf)
+                            End Try
+                        End If
+                    End Using
+                    If Not bWmf Then File.WriteAllBytes(FileName, ms.ToArray())
+                End Using
+            Finally
+                gRef.ReleaseHdc(hdc)
+            End Try
+        End Using
+    End Sub
     ''' <summary>
     ''' Lowercases the name and matches its extension. For example, "Shot.JPG" becomes "shot.jpg"
     ''' and maps to Jpeg. Any other ending, such as ".png" or ".jpeg", keeps the Png default.
