@@ -123,12 +123,12 @@ Public Class frmIdea
 
             'storing all the image infos to image if idea is with image
             Dim myImage As Image
-            If PictureBox1.Image Is Image.FromFile(My.Application.Info.DirectoryPath & "/resource/Files/zero.jpg") Then
+            If PictureBox1.ImageLocation = My.Application.Info.DirectoryPath & "/resource/Files/zero.jpg" Then
                 myImage = Nothing
             Else
                 myImage = PictureBox1.Image
             End If
-            saveDB(ListBox1.Items.Count + 1, TextBox1.Text, myImage, frmMain.getProvList, frmMain.getStopList)
+            saveDB(ListBox1.Items.Count, TextBox1.Text, myImage, frmMain.getProvList, frmMain.getStopList)
 
             ' reset back original picture and text
             TextBox1.Text = "Please enter your idea here."
@@ -204,8 +204,9 @@ Public Class frmIdea
             If ListBox1.SelectedIndex >= 0 Then
                 TextBox1.Text = dt.Rows(ListBox1.SelectedIndex)("desc")
                 If dt.Rows(ListBox1.SelectedIndex)("imageLoc") Is DBNull.Value Then
-                    PictureBox1.ImageLocation = My.Application.Info.DirectoryPath & "/image/zero.jpg"
+                    PictureBox1.ImageLocation = My.Application.Info.DirectoryPath & "/resource/Files/zero.jpg"
                 Else
+                    PictureBox1.ImageLocation = Nothing
                     imageLoc = dt.Rows(ListBox1.SelectedIndex)("imageLoc")
                     imageStream = New MemoryStream(imageLoc)
                     PictureBox1.Image = Image.FromStream(imageStream)
@@ -265,7 +266,7 @@ Public Class frmIdea
                 'save the image and description
                 Dim imageStream As MemoryStream = New MemoryStream
                 Dim imageLoc As Byte() = Nothing
-                If PictureBox1.Image Is Image.FromFile(My.Application.Info.DirectoryPath & "/resource/Files/zero.jpg") Then
+                If PictureBox1.ImageLocation = My.Application.Info.DirectoryPath & "/resource/Files/zero.jpg" Then
                     dt.Rows(ListBox1.SelectedIndex)("imageLoc") = Nothing
                 Else
 
@@ -360,7 +361,7 @@ Public Class frmIdea
 
     '[MANUBAR] load
     Private Sub LoadToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles LoadToolStripMenuItem.Click
-        Dim fs As FileStream
+        Dim fs As FileStream = Nothing
         Dim OSFD As OpenFileDialog = New OpenFileDialog()
         Dim ds As New DataSet
         Try
@@ -379,10 +380,12 @@ Public Class frmIdea
                 updatelistbox()
                 fs.Close()
                 PictureBox1.ImageLocation = My.Application.Info.DirectoryPath & "/resource/Files/zero.jpg"
-                TextBox1.Text = "Please enter your idea here"
+                TextBox1.Text = "Please enter your idea here."
             End If
         Catch ex As Exception
             MsgBox(ex.Message, MsgBoxStyle.Information, "Matrix+")
+        Finally
+            If fs IsNot Nothing Then fs.Close()
         End Try
 
     End Sub
