@@ -278,6 +278,7 @@ Partial Public Class frmMain
 
         End If
 
+        anappWeightP.Dispose()
         Return aList
     End Function
 #End Region
