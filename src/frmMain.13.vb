@@ -29,6 +29,7 @@ Partial Public Class frmMain
         WizIPc12a = ""
         WizIPc22a = ""
         WizIPc12c2 = ""
+        WizIPa2a = ""
         WizIPs2c1 = ""
         WizIPs2c2 = ""
         WizOverallIP = ""
@@ -83,9 +84,9 @@ Partial Public Class frmMain
             SIPc12a = SIPc12a & x & ", "
             _Check.Add(x)
         Next
-        ' Drops the trailing ", ", e.g. "1, 35, " becomes "1, 35"; the trim needs the pairing to
-        ' have returned at least one principle.
-        SIPc12a = SIPc12a.Remove(SIPc12a.Length - 2, 2)
+        ' Drops the trailing ", ", e.g. "1, 35, " becomes "1, 35"; the trim is skipped when the
+        ' pairing returned no principle.
+        If SIPc12a <> "" Then SIPc12a = SIPc12a.Remove(SIPc12a.Length - 2, 2)
         WizIPc12a = SIPc12a
 
         ' Pairing of list 3 with list 4, shown when the pointer enters Wizc22a.
@@ -93,21 +94,21 @@ Partial Public Class frmMain
             SIPc22a = SIPc22a & x & ", "
             _Check.Add(x)
         Next
-        SIPc22a = SIPc22a.Remove(SIPc22a.Length - 2, 2)
+        If SIPc22a <> "" Then SIPc22a = SIPc22a.Remove(SIPc22a.Length - 2, 2)
         WizIPc22a = SIPc22a
         ' Pairing of list 1 with list 3, shown when the pointer enters Wizc12c2.
         For Each x As String In getPrincipleList(c1, s1)
             SIPc12c2 = SIPc12c2 & x & ", "
             _Check.Add(x)
         Next
-        SIPc12c2 = SIPc12c2.Remove(SIPc12c2.Length - 2, 2)
+        If SIPc12c2 <> "" Then SIPc12c2 = SIPc12c2.Remove(SIPc12c2.Length - 2, 2)
         WizIPc12c2 = SIPc12c2
         ' Pairing of list 2 with list 4, shown when the pointer enters Wiza2a.
         For Each x As String In getPrincipleList(c2, s2)
             SIPa2a = SIPa2a & x & ", "
             _Check.Add(x)
         Next
-        SIPa2a = SIPa2a.Remove(SIPa2a.Length - 2, 2)
+        If SIPa2a <> "" Then SIPa2a = SIPa2a.Remove(SIPa2a.Length - 2, 2)
         WizIPa2a = SIPa2a
 
 
@@ -117,7 +118,7 @@ Partial Public Class frmMain
             SIPs2c1 = SIPs2c1 & x & ", "
             _Check.Add(x)
         Next
-        SIPs2c1 = SIPs2c1.Remove(SIPs2c1.Length - 2, 2)
+        If SIPs2c1 <> "" Then SIPs2c1 = SIPs2c1.Remove(SIPs2c1.Length - 2, 2)
         WizIPs2c1 = SIPs2c1
 
         For Each x As String In getPrincipleList(s2t, s1)
@@ -125,7 +126,7 @@ Partial Public Class frmMain
             _Check.Add(x)
         Next
 
-        SIPs2c2 = SIPs2c2.Remove(SIPs2c2.Length - 2, 2)
+        If SIPs2c2 <> "" Then SIPs2c2 = SIPs2c2.Remove(SIPs2c2.Length - 2, 2)
         WizIPs2c2 = SIPs2c2
 
         ' Collapses duplicates and orders the pool by how many pairings returned each principle.
