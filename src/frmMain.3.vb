@@ -106,7 +106,9 @@ Partial Public Class frmMain
         e.DrawBackground()         'Draw the background of the item
 
         drawFont = e.Font
-        e.Graphics.DrawString(Me.lstImproving.Items(e.Index).ToString, drawFont, New SolidBrush(e.ForeColor), e.Bounds)         'Draw the string onto the list box
+        Using textBrush As New SolidBrush(e.ForeColor)
+            e.Graphics.DrawString(Me.lstImproving.Items(e.Index).ToString, drawFont, textBrush, e.Bounds)         'Draw the string onto the list box
+        End Using
 
         e.DrawFocusRectangle()         'Draw the focus rectangle (to let user know which item is selected)
 
@@ -253,30 +255,36 @@ Partial Public Class frmMain
             Dim bktbl As New DataTable
             FileName = My.Application.Info.DirectoryPath & "\userdata.usn"
             Dim s1 As New FileStream(FileName, FileMode.Open, FileAccess.Read)
+            Try
 
-            bktbl = Deserialize(s1)
-            dt.Clear()
-            dt = bktbl
+                bktbl = Deserialize(s1)
+                dt.Clear()
+                dt = bktbl
 
-            Dim da1 As New OleDbDataAdapter()
-            Dim ds1 As New DataSet()
+                Dim da1 As New OleDbDataAdapter()
+                Dim ds1 As New DataSet()
 
-            oledbConn.Open()
-            Dim strSQL1 As String
+                oledbConn.Open()
+                Try
+                    Dim strSQL1 As String
 
-            For Each r As DataRow In dt.Rows
+                    For Each r As DataRow In dt.Rows
 
-                strSQL1 = "UPDATE principles SET usernote = ? WHERE principleID = ?"
+                        strSQL1 = "UPDATE principles SET usernote = ? WHERE principleID = ?"
 
-                da1.UpdateCommand = New OleDb.OleDbCommand(strSQL1, oledbConn)
-                da1.UpdateCommand.Parameters.AddWithValue("@usernote", r.Item("usernote").ToString)
-                da1.UpdateCommand.Parameters.AddWithValue("@id", r.Item("id").ToString)
-                da1.UpdateCommand.ExecuteNonQuery()
+                        da1.UpdateCommand = New OleDb.OleDbCommand(strSQL1, oledbConn)
+                        da1.UpdateCommand.Parameters.AddWithValue("@usernote", r.Item("usernote").ToString)
+                        da1.UpdateCommand.Parameters.AddWithValue("@id", r.Item("id").ToString)
+                        da1.UpdateCommand.ExecuteNonQuery()
 
-            Next
+                    Next
 
-            oledbConn.Close()
-            s1.Close()
+                Finally
+                    oledbConn.Close()
+                End Try
+            Finally
+                s1.Close()
+            End Try
         Else
             FileName = My.Application.Info.DirectoryPath & "\userdata.usn"
             Dim s As FileStream = Serialize(dt, FileName)
@@ -311,23 +319,26 @@ Partial Public Class frmMain
         lstWiz4.Items.Clear()
         LstWiz5.Items.Clear()
         MatrixModule1.oledbConn.Open()
-        Dim cmd_select_wiz_CTA1 As OleDbCommand
-        Dim cmd_reader_wiz_1 As OleDbDataReader
-        Dim select_wiz_CTA1 As String
-        select_wiz_CTA1 = "SELECT parameterDesc" & MatrixModule1.language & " FROM " & MatrixModule1.tableName & " ORDER BY ParameterID"
-        cmd_select_wiz_CTA1 = New OleDbCommand(select_wiz_CTA1, MatrixModule1.oledbConn)
-        cmd_reader_wiz_1 = cmd_select_wiz_CTA1.ExecuteReader
+        Try
+            Dim cmd_select_wiz_CTA1 As OleDbCommand
+            Dim cmd_reader_wiz_1 As OleDbDataReader
+            Dim select_wiz_CTA1 As String
+            select_wiz_CTA1 = "SELECT parameterDesc" & MatrixModule1.language & " FROM " & MatrixModule1.tableName & " ORDER BY ParameterID"
+            cmd_select_wiz_CTA1 = New OleDbCommand(select_wiz_CTA1, MatrixModule1.oledbConn)
+            cmd_reader_wiz_1 = cmd_select_wiz_CTA1.ExecuteReader
 
-        Do While (cmd_reader_wiz_1.Read())
+            Do While (cmd_reader_wiz_1.Read())
 
-            lstWiz1.Items.Add(cmd_reader_wiz_1.GetString(0))
-            lstwiz2.Items.Add(cmd_reader_wiz_1.GetString(0))
-            lstWiz3.Items.Add(cmd_reader_wiz_1.GetString(0))
-            lstWiz4.Items.Add(cmd_reader_wiz_1.GetString(0))
-            LstWiz5.Items.Add(cmd_reader_wiz_1.GetString(0))
-        Loop
+                lstWiz1.Items.Add(cmd_reader_wiz_1.GetString(0))
+                lstwiz2.Items.Add(cmd_reader_wiz_1.GetString(0))
+                lstWiz3.Items.Add(cmd_reader_wiz_1.GetString(0))
+                lstWiz4.Items.Add(cmd_reader_wiz_1.GetString(0))
+                LstWiz5.Items.Add(cmd_reader_wiz_1.GetString(0))
+            Loop
 
-        MatrixModule1.oledbConn.Close()
+        Finally
+            MatrixModule1.oledbConn.Close()
+        End Try
 
         Select Case Industry
 
