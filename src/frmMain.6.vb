@@ -281,6 +281,7 @@ Partial Public Class frmMain
       lblSuggestedPrinciples.Text = PrintValues(principleArray)
       createShockwaves(principleArray)
     Catch ex As Exception
+      oledbConn.Close()
       MsgBox(ex.Message, MsgBoxStyle.Information, "Matrix+")
     End Try
   End Sub
