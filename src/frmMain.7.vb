@@ -161,7 +161,7 @@ Partial Public Class frmMain
 
                                         Exit For
                                     Else
-                                        weightArray3.Add(10)
+                                        weightArray3(k) = weightArray3(k) + 10
                                     End If
                                 End If
                             Next
@@ -248,6 +248,7 @@ Partial Public Class frmMain
             ' The failure is shown to the user; the function result is then Nothing because it was
             ' never assigned.
             MsgBox(ex.Message, MsgBoxStyle.Information, "Matrix+")
+            If oledbConn.State = System.Data.ConnectionState.Open Then oledbConn.Close()
         End Try
     End Function
 
@@ -381,7 +382,7 @@ Partial Public Class frmMain
 
                                     Exit For
                                 Else
-                                    weightArray.Add(10)
+                                    weightArray(k) = weightArray(k) + 10
                                 End If
                             End If
                         Next
