@@ -141,6 +141,7 @@ Partial Public Class frmMain
             lstImproving.ColumnWidth = columnWidth
             lstStopping.ColumnWidth = columnWidth
         Catch exp As Exception
+            If oledbConn.State = ConnectionState.Open Then oledbConn.Close()
             MsgBox(exp.Message, MsgBoxStyle.Information, "Matrix+")
         End Try
     End Sub
@@ -165,7 +166,9 @@ Partial Public Class frmMain
             For Each item In strCollection
                 ' MeasureString returns a Single, and CInt rounds it to the nearest whole pixel,
                 ' with halves going to the even number.
-                itemWidth = CInt(lstImproving.CreateGraphics().MeasureString(item, lstImproving.Font).Width)
+                Using g As Graphics = lstImproving.CreateGraphics()
+                    itemWidth = CInt(g.MeasureString(item, lstImproving.Font).Width)
+                End Using
                 If itemWidth > maxWidth Then maxWidth = itemWidth
             Next
             Return maxWidth
@@ -537,16 +540,16 @@ Partial Public Class frmMain
                                 End If
                             Else
                                 ' For a principle already listed, 5 points are added; an existing
-                                ' 40 becomes 45. Here the weight lookup compares param, the
-                                ' principle, with Weight_Factor_Improving, and adds bonusScore
-                                ' when nothing matches.
+                                ' 40 becomes 45. Here the weight lookup compares parameterString
+                                ' with Weight_Factor_Improving, and adds bonusScore when nothing
+                                ' matches.
                                 For yCounter = 0 To principleArray.Count - 1
                                     If principleArray(yCounter) = param Then
                                         rankArray(yCounter) = rankArray(yCounter) + 5
 
                                         If weight_value_improving.Count > 0 Then
                                             For xCounter = 0 To weight_value_improving.Count - 1
-                                                If Weight_Factor_Improving(xCounter) = param Then
+                                                If Weight_Factor_Improving(xCounter) = parameterString Then
                                                     weightArray(yCounter) = weightArray(yCounter) + weight_value_improving(xCounter)
                                                     Exit For
                                                 ElseIf xCounter = weight_value_improving.Count - 1 Then
@@ -590,8 +593,8 @@ Partial Public Class frmMain
             adapter.SelectCommand = oCommand
             ds.Clear()
             adapter.Fill(ds)
-            ' If the query returns no rows, Rows(0) throws. The Catch then shows the message, and
-            ' the Close call below is never reached.
+            ' If the query returns no rows, Rows(0) throws. The Catch then shows the message and
+            ' closes the connection.
             Num = CInt(ds.Tables(0).Rows(0).Item(0))
 
             Call GetParam(keywordTable)
@@ -609,6 +612,7 @@ Partial Public Class frmMain
 
             End If
         Catch exp As Exception
+            If oledbConn.State = ConnectionState.Open Then oledbConn.Close()
             MsgBox(exp.Message, MsgBoxStyle.Information, "Matrix+")
         End Try
     End Sub
@@ -623,20 +627,22 @@ Partial Public Class frmMain
     Private Sub GetParam(ByVal table As String)
         Dim strCmdParam As String
         Dim strCmdBMParam As String
+        Dim found As ArrayList = Nothing
         Try
             Select Case language
                 Case "CHI"
                     strCmdParam = "SELECT ParameterDescCHI FROM Parameter where ParameterID= " & Num
-                    RetrieveParam(strCmdParam)
+                    found = RetrieveParam(strCmdParam)
                 Case Else
                     If table = "BMdcKeywords" Then
                         strCmdBMParam = "SELECT ParameterDesc FROM BizManParameter where ParameterID= " & Num
-                        RetrieveParam(strCmdBMParam)
+                        found = RetrieveParam(strCmdBMParam)
                     Else
                         strCmdParam = "SELECT ParameterDesc FROM Parameter where ParameterID= " & Num
-                        RetrieveParam(strCmdParam)
+                        found = RetrieveParam(strCmdParam)
                     End If
             End Select
+            If found IsNot Nothing Then ListBox3.Items.AddRange(found.ToArray())
 
         Catch exp As Exception
             MsgBox(exp.Message, MsgBoxStyle.Information, "Matrix+")
