@@ -100,9 +100,9 @@ Partial Public Class frmMain
         Dim position As Point
         Select Case e.Button
             Case MouseButtons.Right
-                ' Show(Point) takes screen coordinates. The point used is the click's position
-                ' inside the list, moved 100 pixels down.
-                position = New Point(e.X, e.Y + 100)
+                ' Show(Point) takes screen coordinates. The click's position inside the list is
+                ' converted to screen coordinates.
+                position = lstImproving.PointToScreen(New Point(e.X, e.Y))
                 ContextMenuStrip1.Show(position)
             Case MouseButtons.Left
                 txtBoxDesc.Visible = True
@@ -115,14 +115,14 @@ Partial Public Class frmMain
 
     End Sub
     ''' <summary>
-    ''' Works like the improving list's MouseDown, but opens the stopping context menu with a
-    ''' 350-pixel downward offset.
+    ''' Works like the improving list's MouseDown, but opens the stopping context menu at the
+    ''' pointer.
     ''' </summary>
     Private Sub lstStopping_MouseDown(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles lstStopping.MouseDown
         Dim position As Point
         Select Case e.Button
             Case MouseButtons.Right
-                position = New Point(e.X, e.Y + 350)
+                position = lstStopping.PointToScreen(New Point(e.X, e.Y))
                 ContextMenuStrip2.Show(position)
             Case MouseButtons.Left
                 txtBoxDesc.Visible = True
@@ -158,7 +158,8 @@ Partial Public Class frmMain
     ''' language is appended to the column name. For example, Industry "-BM" with language "GER"
     ''' queries BizManParameter WHERE ParameterDescGER = ?. The result is the parameter, a newline,
     ''' then the tooltip. An Industry value outside the three cases returns "" without touching the
-    ''' database. A description with no matching row makes Rows(0) raise an exception.
+    ''' database. A description with no matching row makes Rows(0) raise an exception, and the
+    ''' connection is closed all the same.
     ''' </summary>
     Public Function getDesc(ByVal Parameter As String) As String
         Dim MyCommand As New OleDbCommand
@@ -166,41 +167,45 @@ Partial Public Class frmMain
         Dim MyDataSet As New DataSet
         MyCommand = oledbConn.CreateCommand()
         Dim desc As String = ""
-        Select Case Industry
-            Case ""
-                ' The table and column names are built into the SQL text. The parameter value is
-                ' bound through the ? placeholder, which OLE DB fills by position, not by the
-                ' @Parameter name.
-                oledbstr = "SELECT ParameterTooltip FROM TechParameter WHERE ParameterDesc" + language + " = ?"
-                oledbConn.Open()
-                MyCommand.CommandText = oledbstr
-                MyCommand.Parameters.AddWithValue("@Parameter", Parameter)
-                MyDataAdapter.SelectCommand = MyCommand
-                MyDataSet.Clear()
-                MyDataAdapter.Fill(MyDataSet)
-                desc = Parameter & Environment.NewLine + MyDataSet.Tables(0).Rows(0).Item("ParameterTooltip")
-                oledbConn.Close()
-            Case "-BM"
-                oledbstr = "SELECT ParameterTooltip FROM BizManParameter WHERE ParameterDesc" + language + " = ?"
-                oledbConn.Open()
-                MyCommand.CommandText = oledbstr
-                MyCommand.Parameters.AddWithValue("@Parameter", Parameter)
-                MyDataAdapter.SelectCommand = MyCommand
-                MyDataSet.Clear()
-                MyDataAdapter.Fill(MyDataSet)
-                desc = Parameter & Environment.NewLine + MyDataSet.Tables(0).Rows(0).Item("ParameterTooltip")
-                oledbConn.Close()
-            Case "-IT"
-                oledbstr = "SELECT ParameterTooltip FROM InfoTechParameter WHERE ParameterDesc" + language + " = ?"
-                oledbConn.Open()
-                MyCommand.CommandText = oledbstr
-                MyCommand.Parameters.AddWithValue("@Parameter", Parameter)
-                MyDataAdapter.SelectCommand = MyCommand
-                MyDataSet.Clear()
-                MyDataAdapter.Fill(MyDataSet)
-                desc = Parameter & Environment.NewLine + MyDataSet.Tables(0).Rows(0).Item("ParameterTooltip")
-                oledbConn.Close()
-        End Select
+        Try
+            Select Case Industry
+                Case ""
+                    ' The table and column names are built into the SQL text. The parameter value is
+                    ' bound through the ? placeholder, which OLE DB fills by position, not by the
+                    ' @Parameter name.
+                    oledbstr = "SELECT ParameterTooltip FROM TechParameter WHERE ParameterDesc" + language + " = ?"
+                    oledbConn.Open()
+                    MyCommand.CommandText = oledbstr
+                    MyCommand.Parameters.AddWithValue("@Parameter", Parameter)
+                    MyDataAdapter.SelectCommand = MyCommand
+                    MyDataSet.Clear()
+                    MyDataAdapter.Fill(MyDataSet)
+                    desc = Parameter & Environment.NewLine + MyDataSet.Tables(0).Rows(0).Item("ParameterTooltip")
+                    oledbConn.Close()
+                Case "-BM"
+                    oledbstr = "SELECT ParameterTooltip FROM BizManParameter WHERE ParameterDesc" + language + " = ?"
+                    oledbConn.Open()
+                    MyCommand.CommandText = oledbstr
+                    MyCommand.Parameters.AddWithValue("@Parameter", Parameter)
+                    MyDataAdapter.SelectCommand = MyCommand
+                    MyDataSet.Clear()
+                    MyDataAdapter.Fill(MyDataSet)
+                    desc = Parameter & Environment.NewLine + MyDataSet.Tables(0).Rows(0).Item("ParameterTooltip")
+                    oledbConn.Close()
+                Case "-IT"
+                    oledbstr = "SELECT ParameterTooltip FROM InfoTechParameter WHERE ParameterDesc" + language + " = ?"
+                    oledbConn.Open()
+                    MyCommand.CommandText = oledbstr
+                    MyCommand.Parameters.AddWithValue("@Parameter", Parameter)
+                    MyDataAdapter.SelectCommand = MyCommand
+                    MyDataSet.Clear()
+                    MyDataAdapter.Fill(MyDataSet)
+                    desc = Parameter & Environment.NewLine + MyDataSet.Tables(0).Rows(0).Item("ParameterTooltip")
+                    oledbConn.Close()
+            End Select
+        Finally
+            oledbConn.Close()
+        End Try
 
         Return desc
     End Function
