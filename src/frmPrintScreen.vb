@@ -144,10 +144,10 @@ Public Class frmPrintScreen
             saveFileDialog1.RestoreDirectory = True
 
             If saveFileDialog1.ShowDialog() = Windows.Forms.DialogResult.OK Then
-                ' The format depends only on the end of the name, and the check is case-sensitive.
-                ' "a.jpg" is saved as JPEG, "a.gif" as GIF, and any other name, such as "a.JPG" or
-                ' "a.bmp", is written as BMP.
-                If saveFileDialog1.FileName.EndsWith("jpg") Then
+                ' The format depends only on the end of the name. The JPEG check ignores case and
+                ' the GIF check is case-sensitive. "a.jpg" or "a.JPEG" is saved as JPEG, "a.gif" as
+                ' GIF, and any other name, such as "a.bmp", is written as BMP.
+                If saveFileDialog1.FileName.ToLower().EndsWith("jpg") OrElse saveFileDialog1.FileName.ToLower().EndsWith("jpeg") Then
                     Me.PictureBox1.Image.Save(saveFileDialog1.FileName, System.Drawing.Imaging.ImageFormat.Jpeg)
                 ElseIf saveFileDialog1.FileName.EndsWith("gif") Then
                     Me.PictureBox1.Image.Save(saveFileDialog1.FileName, Drawing.Imaging.ImageFormat.Gif)
@@ -178,11 +178,20 @@ Public Class frmPrintScreen
                     m_Y1 = e.Y
                     m_Y2 = e.Y
 
+                    ' Release the objects from the previous selection.
+                    Dim old_temp As Bitmap = m_TempBitmap
+                    If m_Gr IsNot Nothing Then m_Gr.Dispose()
+                    If m_Pen IsNot Nothing Then m_Pen.Dispose()
+
                     ' Create the temporary bitmap.
                     m_TempBitmap = New Bitmap(m_CurrentBitmap)
                     m_Gr = Graphics.FromImage(m_TempBitmap)
                     m_Pen = New Pen(Color.Yellow, 2.5)
                     m_Pen.DashStyle = Drawing2D.DashStyle.Solid
+                    If old_temp IsNot Nothing Then
+                        If PictureBox1.Image Is old_temp Then PictureBox1.Image = m_TempBitmap
+                        old_temp.Dispose()
+                    End If
 
                 Catch ex As Exception
                     MsgBox(ex.Message, MsgBoxStyle.Information, "Matrix+")
@@ -278,11 +287,13 @@ Public Class frmPrintScreen
                 Math.Min(m_Y1, m_Y2), _
                 Math.Abs(m_X1 - m_X2), _
                 Math.Abs(m_Y1 - m_Y2))
+            ' A click without a drag makes a rectangle of zero width and height, and nothing is
+            ' copied.
+            If dest_rect.Width = 0 OrElse dest_rect.Height = 0 Then Exit Sub
 
             Dim bm_copy As Bitmap
             ' The pixels are copied from m_CurrentBitmap, so the yellow outline shown on screen is
-            ' not part of the copy. A click without a drag makes a rectangle of zero width and
-            ' height.
+            ' not part of the copy.
             bm_copy = m_CurrentBitmap.Clone(dest_rect, m_CurrentBitmap.PixelFormat)
             picCopy.Image = bm_copy
 
@@ -302,14 +313,14 @@ Public Class frmPrintScreen
     End Sub
 
     ''' <summary>
-    ''' Copies the last crop. If there is none, the displayed image is stored in picCopy first, and
-    ''' later Copy and Paste use that image until the next crop or Reset. The True argument keeps
+    ''' Copies the last crop. If there is none, a copy of the displayed image is stored in picCopy
+    ''' first, and later Copy and Paste use that image until the next crop or Reset. The True argument keeps
     ''' the data on the clipboard after the application exits.
     ''' </summary>
     Private Sub CopyToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CopyToolStripMenuItem.Click, ToolStripMenuItem1.Click
         Try
             If picCopy.Image Is Nothing Then
-                picCopy.Image = Me.PictureBox1.Image
+                picCopy.Image = New Bitmap(Me.PictureBox1.Image)
                 Clipboard.SetDataObject(CType(Me.picCopy.Image, Bitmap), True)
             Else
                 Clipboard.SetDataObject(CType(Me.picCopy.Image, Bitmap), True)
@@ -321,7 +332,8 @@ Public Class frmPrintScreen
 
     ''' <summary>
     ''' Does nothing unless the clipboard holds a Bitmap. It draws the clipboard image at the
-    ''' top-left of picCopy's image, in place, and then displays that image. Parts of a larger
+    ''' top-left of picCopy's image, in place, and then displays that image; without a crop,
+    ''' picCopy first gets a copy of the displayed image. Parts of a larger
     ''' pasted image that fall outside the target are cut off, and a smaller one leaves the rest of
     ''' the target visible.
     ''' </summary>
@@ -332,9 +344,11 @@ Public Class frmPrintScreen
         Try
             DataObj = Clipboard.GetDataObject
             If DataObj.GetDataPresent(GetType(Bitmap)) Then
+                If picCopy.Image Is Nothing Then picCopy.Image = New Bitmap(PictureBox1.Image)
                 bm = CType(picCopy.Image, Bitmap)
                 g_g = Graphics.FromImage(bm)
                 g_g.DrawImage(CType(DataObj.GetData(GetType(Bitmap)), Bitmap), 0, 0)
+                g_g.Dispose()
                 PictureBox1.Image = bm
             End If
         Catch ex As Exception
