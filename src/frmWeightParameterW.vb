@@ -140,8 +140,8 @@ Public Class frmWeightParameterW
                             ' conflict_I is taken from _weight_value_stopping on a match and set
                             ' to 10 when X2 reaches the last stopping index first.
                             If _weight_value_stopping.Count > 0 Then
-                                For X2 As Integer = 0 To _weight_value_improving.Count - 1
-                                    If _Weight_Factor_Stopping(aa) = _contradiction(k) Then
+                                For X2 As Integer = 0 To _weight_value_stopping.Count - 1
+                                    If _Weight_Factor_Stopping(X2) = _contradiction(k) Then
                                         conflict_I = _weight_value_stopping(X2)
                                         Exit For
 
@@ -180,8 +180,8 @@ Public Class frmWeightParameterW
                                         Next
                                     End If
                                     If _weight_value_stopping.Count > 0 Then
-                                        For X4 As Integer = 0 To _weight_value_improving.Count - 1
-                                            If _Weight_Factor_Stopping(aa) = _contradiction(k) Then
+                                        For X4 As Integer = 0 To _weight_value_stopping.Count - 1
+                                            If _Weight_Factor_Stopping(X4) = _contradiction(k) Then
                                                 conflict_I = _weight_value_stopping(X4)
                                                 Exit For
 
@@ -228,8 +228,8 @@ Public Class frmWeightParameterW
                                 Next
                             End If
                             If _weight_value_stopping.Count > 0 Then
-                                For X6 As Integer = 0 To _weight_value_improving.Count - 1
-                                    If _Weight_Factor_Stopping(cc) = _contradiction(k) Then
+                                For X6 As Integer = 0 To _weight_value_stopping.Count - 1
+                                    If _Weight_Factor_Stopping(X6) = _contradiction(k) Then
                                         conflict_I = _weight_value_stopping(X6)
                                         Exit For
 
@@ -259,8 +259,8 @@ Public Class frmWeightParameterW
                                         Next
                                     End If
                                     If _weight_value_stopping.Count > 0 Then
-                                        For X8 As Integer = 0 To _weight_value_improving.Count - 1
-                                            If _Weight_Factor_Stopping(cc) = _contradiction(k) Then
+                                        For X8 As Integer = 0 To _weight_value_stopping.Count - 1
+                                            If _Weight_Factor_Stopping(X8) = _contradiction(k) Then
                                                 conflict_I = _weight_value_stopping(X8)
                                                 Exit For
 
@@ -306,8 +306,8 @@ Public Class frmWeightParameterW
                                 Next
                             End If
                             If _weight_value_stopping.Count > 0 Then
-                                For X10 As Integer = 0 To _weight_value_improving.Count - 1
-                                    If _Weight_Factor_Stopping(ee) = _contradiction(k) Then
+                                For X10 As Integer = 0 To _weight_value_stopping.Count - 1
+                                    If _Weight_Factor_Stopping(X10) = _contradiction(k) Then
                                         conflict_I = _weight_value_stopping(X10)
                                         Exit For
 
@@ -335,8 +335,8 @@ Public Class frmWeightParameterW
                                         Next
                                     End If
                                     If _weight_value_stopping.Count > 0 Then
-                                        For X12 As Integer = 0 To _weight_value_improving.Count - 1
-                                            If _Weight_Factor_Stopping(ee) = _contradiction(k) Then
+                                        For X12 As Integer = 0 To _weight_value_stopping.Count - 1
+                                            If _Weight_Factor_Stopping(X12) = _contradiction(k) Then
                                                 conflict_I = _weight_value_stopping(X12)
                                                 Exit For
                                             End If
@@ -378,8 +378,8 @@ Public Class frmWeightParameterW
                                 Next
                             End If
                             If _weight_value_stopping.Count > 0 Then
-                                For X14 As Integer = 0 To _weight_value_improving.Count - 1
-                                    If _Weight_Factor_Stopping(gg) = _contradiction(k) Then
+                                For X14 As Integer = 0 To _weight_value_stopping.Count - 1
+                                    If _Weight_Factor_Stopping(X14) = _contradiction(k) Then
                                         conflict_I = _weight_value_stopping(X14)
                                         Exit For
 
@@ -408,8 +408,8 @@ Public Class frmWeightParameterW
                                         Next
                                     End If
                                     If _weight_value_stopping.Count > 0 Then
-                                        For X16 As Integer = 0 To _weight_value_improving.Count - 1
-                                            If _Weight_Factor_Stopping(gg) = _contradiction(k) Then
+                                        For X16 As Integer = 0 To _weight_value_stopping.Count - 1
+                                            If _Weight_Factor_Stopping(X16) = _contradiction(k) Then
                                                 conflict_I = _weight_value_stopping(X16)
                                                 Exit For
 
