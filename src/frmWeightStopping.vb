@@ -1,8 +1,8 @@
 ''' <summary>
 ''' Shows each stopping parameter name from Weight_Factor_Stopping beside its weight from
-''' weight_value_stopping, or beside 10 while that list is empty. On OK, the weight list is cleared
-''' and refilled in grid row order, and the dialog closes only when every row passes the range
-''' check. The two lists are matched by index.
+''' weight_value_stopping, or beside 10 while that list is empty. On OK, the weight list is refilled
+''' in grid row order and the dialog closes, but only when every row passes the range check;
+''' otherwise the list keeps its weights. The two lists are matched by index.
 ''' </summary>
 Public Class frmWeightStopping
 
@@ -25,16 +25,20 @@ Public Class frmWeightStopping
 
     Private Sub GlassButton1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnOK.Click
         Try
-            weight_value_stopping.Clear()
+            Dim newWeights As New List(Of Integer)
             For I = 0 To Weight_Factor_Stopping.Count - 1
                 ' Each text is converted to a number before comparing, so "1.4" passes and CInt
                 ' stores 1. Non-numeric or empty cells throw and are reported below.
                 If DataGridView1.Rows(I).Cells("Weight").Value.ToString <= 100 And DataGridView1.Rows(I).Cells("Weight").Value.ToString >= 1 Then
-                    weight_value_stopping.Add(CInt(DataGridView1.Rows(I).Cells("Weight").Value.ToString))
+                    newWeights.Add(CInt(DataGridView1.Rows(I).Cells("Weight").Value.ToString))
                 Else
                     MsgBox("Range of the weight factor only 1-100,please key in another value", MsgBoxStyle.Information, "Matrix+")
                     Exit Sub
                 End If
+            Next
+            weight_value_stopping.Clear()
+            For Each w As Integer In newWeights
+                weight_value_stopping.Add(w)
             Next
             Me.Close()
         Catch ex As Exception
