@@ -45,8 +45,10 @@ Public Class shockarray
 
         If Count > 0 Then
 
-            HostContainer.Controls.Remove(Item(Count - 1))    ' remove it from the container collection
+            Dim lastShock As shockbutton = Item(Count - 1)
+            HostContainer.Controls.Remove(lastShock)    ' remove it from the container collection
             List.RemoveAt(Count - 1)            ' remove it from the internal collection
+            lastShock.Dispose()                 ' release the tile and its child controls
 
         End If
 
