@@ -46,6 +46,7 @@ Public Class shockarray2
         If Count > 0 Then
 
             HostContainer.Controls.Remove(Item(Count - 1))    ' remove it from the container collection
+            Item(Count - 1).Dispose()           ' release the tile and its control
             List.RemoveAt(Count - 1)            ' remove it from the internal collection
 
         End If
