@@ -216,6 +216,7 @@ Public Class shockbutton
 
         frmPrinciple1.Hide()
         frmPrinciple1.ShowDialog()
+        frmPrinciple1.Dispose()
 
     End Sub
 
@@ -236,6 +237,7 @@ Public Class shockbutton
         ' A new window is created for each hover, and ShowDialog keeps this handler from returning
         ' until it closes.
         frmPrinciple1.ShowDialog()
+        frmPrinciple1.Dispose()
     End Sub
 
     Private Sub shockbutton_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
