@@ -1,7 +1,8 @@
 ''' <summary>
 ''' Shows each improving parameter name from Weight_Factor_Improving beside its weight from
-''' weight_value_improving, or beside 10 while that list is empty. On OK, the weight list is cleared
-''' and refilled in grid row order, and the dialog closes only when every row is within 1 to 100.
+''' weight_value_improving, or beside 10 while that list is empty. On OK, the weight list is
+''' refilled in grid row order and the dialog closes, but only when every row is within 1 to 100;
+''' otherwise the list keeps its weights.
 ''' </summary>
 Public Class frmWeightImproving
 
@@ -24,14 +25,18 @@ Public Class frmWeightImproving
 
     Private Sub btnOK_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnOK.Click
         Try
-            weight_value_improving.Clear()
+            Dim newWeights As New List(Of Integer)
             For I = 0 To Weight_Factor_Improving.Count - 1
                 If DataGridView1.Rows(I).Cells("Weight").Value.ToString <= 100 And DataGridView1.Rows(I).Cells("Weight").Value.ToString >= 1 Then
-                    weight_value_improving.Add(CInt(DataGridView1.Rows(I).Cells("Weight").Value.ToString))
+                    newWeights.Add(CInt(DataGridView1.Rows(I).Cells("Weight").Value.ToString))
                 Else
                     MsgBox("Range of the weight factor only 1-100,please key in another value", MsgBoxStyle.Information, "Matrix+")
                     Exit Sub
                 End If
+            Next
+            weight_value_improving.Clear()
+            For Each w As Integer In newWeights
+                weight_value_improving.Add(w)
             Next
             Me.Close()
         Catch ex As Exception
