@@ -617,6 +617,7 @@ Partial Public Class frmMain
             txtBoxDesc.Visible = False
 
         Catch ex As Exception
+            oledbConn.Close()
             MsgBox(ex.Message, MsgBoxStyle.Information, "Matrix+")
         End Try
     End Sub

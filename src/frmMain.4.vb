@@ -258,6 +258,7 @@ Partial Public Class frmMain
         Catch ex As Exception
             ' Any database or lookup failure ends the run with its message in a dialog, and the
             ' label keeps its previous text.
+            oledbConn.Close()
             MsgBox(ex.Message, MsgBoxStyle.Information, "Matrix+")
         End Try
 
