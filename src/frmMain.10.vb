@@ -620,5 +620,6 @@ Partial Public Class frmMain
             oledbConn.Close()
             MsgBox(ex.Message, MsgBoxStyle.Information, "Matrix+")
         End Try
+        weightdlg.Dispose()
     End Sub
 End Class

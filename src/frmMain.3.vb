@@ -517,6 +517,7 @@ Partial Public Class frmMain
         Catch ex As Exception
             MsgBox(ex.Message, MsgBoxStyle.Information, "Matrix+")
         End Try
+        selectedWeight.Dispose()
 
     End Sub
 
