@@ -45,6 +45,9 @@ Public Class RankingTests
             Sub()
                 Domain(Main.rdoTechnical)
                 Assert.Equal(Db.Value("SELECT AveragedList FROM TechParameter WHERE ParameterID=10"), Process({"Force"}, {}))
+                ' 35 is in all four lists (10 + 20 + 15 + 10 = 55), and their summed weight of 40
+                ' doubles it past 40, which three lists give 75
+                Assert.StartsWith("35, 40", Process({"Weight of moving object", "Weight of stationary object", "Volume of stationary object", "Speed"}, {}))
             End Sub)
     End Sub
 
@@ -117,6 +120,19 @@ Public Class RankingTests
                     Main.ChangeWeightFactorToolStripMenuItem.PerformClick()
                     Assert.Empty(dialogs.Messages)
                 End Using
+                Assert.Equal(New Object() {40, 10}, weight_value_stopping.ToArray())
+                Using dialogs As New Dialogs
+                    dialogs.OnShown(GetType(frmWeightStopping)) =
+                        Sub(f)
+                            Dim weights As frmWeightStopping = CType(f, frmWeightStopping)
+                            weights.DataGridView1.Rows(1).Cells("Weight").Value = "0"
+                            weights.btnOK.PerformClick()
+                            weights.Close()
+                        End Sub
+                    Main.ChangeWeightFactorToolStripMenuItem.PerformClick()
+                    Assert.Contains("1-100", dialogs.Messages(0))
+                End Using
+                ' a row out of range leaves the stored weights as they were
                 Assert.Equal(New Object() {40, 10}, weight_value_stopping.ToArray())
             End Sub)
     End Sub

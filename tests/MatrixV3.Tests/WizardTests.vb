@@ -76,6 +76,18 @@ Public Class WizardTests
                 ' Cost, is ranked from cell 6,1
                 Dim more As ArrayList = Main.getPrincipleList(New ArrayList({"Cost", "Risk"}), New ArrayList({"Cost"}))
                 Assert.Equal({"35", "8"}, more.Cast(Of String).ToArray())
+
+                ' the dialog closed without OK leaves that pairing empty, and Process ranks the rest
+                SelectItems(Main.lstWiz1, "Cost")
+                SelectItems(Main.lstwiz2, "Cost")
+                Using dialogs As New Dialogs
+                    dialogs.OnShown(GetType(frmWeightParameterW)) = Sub(f) f.Close()
+                    Main.Button3.PerformClick()
+                    Assert.Empty(dialogs.Messages)
+                End Using
+                Assert.True(Main.LblWizStatus.Visible)
+                Raise(Main.Wizc12a, "OnMouseEnter", EventArgs.Empty)
+                Assert.Equal("", Main.LblWizStatus.Text)
             End Sub)
     End Sub
 
