@@ -31,7 +31,7 @@ Partial Public Class frmMain
     ''' <summary>
     ''' Switches both parameter lists to alphabetical order and moves the menu check mark from the
     ''' numeric item to this one, so only one sort option is marked. Any error is shown in a message
-    ''' box with style 64 + 0, which is the information icon and an OK button.
+    ''' box with the information icon and an OK button.
     ''' </summary>
     Private Sub SortByAlphabetToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MnuItemSortAlphabetically.Click
         Try
@@ -46,7 +46,7 @@ Partial Public Class frmMain
             MnuItemSortAlphabetically.Checked = True
 
         Catch ex As Exception
-            MsgBox(ex.Message, 64 + 0, "Matrix+")
+            MsgBox(ex.Message, MsgBoxStyle.Information, "Matrix+")
         End Try
     End Sub
 
@@ -87,7 +87,7 @@ Partial Public Class frmMain
             DefaultIPArray.Clear()
 
         Catch ex As Exception
-            MsgBox(ex.Message, 64 + 0, "Matrix+")
+            MsgBox(ex.Message, MsgBoxStyle.Information, "Matrix+")
         End Try
 
     End Sub
@@ -244,7 +244,7 @@ Partial Public Class frmMain
             End If
 
         Catch ex As Exception
-            MsgBox(ex.Message, 64 + 0, "Matrix+")
+            MsgBox(ex.Message, MsgBoxStyle.Information, "Matrix+")
         End Try
 
     End Sub
@@ -315,7 +315,7 @@ Partial Public Class frmMain
             End If
 
         Catch ex As Exception
-            MsgBox(ex.Message, 64 + 0, "Matrix+")
+            MsgBox(ex.Message, MsgBoxStyle.Information, "Matrix+")
         End Try
 
     End Sub
@@ -338,10 +338,10 @@ Partial Public Class frmMain
                 Next
                 wf.ShowDialog()
             Else
-                MsgBox("Sorry,you are not allow to change the weight of improving parameter without selecting it", 64 + 0, "Matrix+")
+                MsgBox("Sorry,you are not allow to change the weight of improving parameter without selecting it", MsgBoxStyle.Information, "Matrix+")
             End If
         Catch ex As Exception
-            MsgBox(ex.Message, 64 + 0, "Matrix+")
+            MsgBox(ex.Message, MsgBoxStyle.Information, "Matrix+")
         End Try
     End Sub
 
@@ -360,10 +360,10 @@ Partial Public Class frmMain
                 Next
                 st.ShowDialog()
             Else
-                MsgBox("Sorry,you are not allow to change the weight of stopping parameter without selecting it", 64 + 0, "Matrix+")
+                MsgBox("Sorry,you are not allow to change the weight of stopping parameter without selecting it", MsgBoxStyle.Information, "Matrix+")
             End If
         Catch ex As Exception
-            MsgBox(ex.Message, 64 + 0, "Matrix+")
+            MsgBox(ex.Message, MsgBoxStyle.Information, "Matrix+")
         End Try
     End Sub
 
@@ -378,7 +378,7 @@ Partial Public Class frmMain
                 GlassButton4_Click(sender, e)
             End If
         Catch ex As Exception
-            MsgBox(ex.Message, 64 + 0, "Matrix+")
+            MsgBox(ex.Message, MsgBoxStyle.Information, "Matrix+")
         End Try
 
     End Sub
@@ -412,7 +412,7 @@ Partial Public Class frmMain
             txtBoxDesc.Visible = False
 
         Catch ex As Exception
-            MsgBox(ex.Message, 64 + 0, "Matrix+")
+            MsgBox(ex.Message, MsgBoxStyle.Information, "Matrix+")
         End Try
 
 
@@ -440,7 +440,7 @@ Partial Public Class frmMain
 
             txtBoxDesc.Visible = False
         Catch ex As Exception
-            MsgBox(ex.Message, 64 + 0, "Matrix+")
+            MsgBox(ex.Message, MsgBoxStyle.Information, "Matrix+")
         End Try
 
 
@@ -467,7 +467,7 @@ Partial Public Class frmMain
             Me.WindowState = FormWindowState.Normal
             Me.WindowState = FormWindowState.Maximized
         Catch ex As Exception
-            MsgBox(ex.Message, 64 + 0, "Matrix+")
+            MsgBox(ex.Message, MsgBoxStyle.Information, "Matrix+")
         End Try
     End Sub
 
@@ -592,7 +592,7 @@ Partial Public Class frmMain
             Me.WindowState = FormWindowState.Normal
             Me.WindowState = FormWindowState.Maximized
         Catch ex As Exception
-            MsgBox(ex.Message, 64 + 0, "Matrix+")
+            MsgBox(ex.Message, MsgBoxStyle.Information, "Matrix+")
         End Try
 
 
@@ -621,7 +621,7 @@ Partial Public Class frmMain
             Me.WindowState = FormWindowState.Maximized
 
         Catch ex As Exception
-            MsgBox(ex.Message, 64 + 0, "Matrix+")
+            MsgBox(ex.Message, MsgBoxStyle.Information, "Matrix+")
         End Try
 
     End Sub
@@ -646,7 +646,7 @@ Partial Public Class frmMain
             Me.WindowState = FormWindowState.Normal
             Me.WindowState = FormWindowState.Maximized
         Catch ex As Exception
-            MsgBox(ex.Message, 64 + 0, "Matrix+")
+            MsgBox(ex.Message, MsgBoxStyle.Information, "Matrix+")
         End Try
 
     End Sub
@@ -671,7 +671,7 @@ Partial Public Class frmMain
             Me.WindowState = FormWindowState.Normal
             Me.WindowState = FormWindowState.Maximized
         Catch ex As Exception
-            MsgBox(ex.Message, 64 + 0, "Matrix+")
+            MsgBox(ex.Message, MsgBoxStyle.Information, "Matrix+")
         End Try
 
     End Sub
