@@ -20,7 +20,7 @@ Partial Public Class frmMain
     Private Sub Button3_Click1(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button3.Click
         ' Moves to the results tab and discards the previous contradiction and wizard animations
         ' before new ones are built.
-        CType(TabControlEX1, TabControl).SelectedIndex = 1
+        TabControlEX1.SelectedIndex = 1
         _contradiction.Clear()
         ClearShockwavesW()
 

@@ -321,9 +321,9 @@ Public Class frmPrintScreen
         Try
             If picCopy.Image Is Nothing Then
                 picCopy.Image = New Bitmap(Me.PictureBox1.Image)
-                Clipboard.SetDataObject(CType(Me.picCopy.Image, Bitmap), True)
+                Clipboard.SetDataObject(Me.picCopy.Image, True)
             Else
-                Clipboard.SetDataObject(CType(Me.picCopy.Image, Bitmap), True)
+                Clipboard.SetDataObject(Me.picCopy.Image, True)
             End If
         Catch ex As Exception
             MsgBox(ex.Message, MsgBoxStyle.Information, "Matrix+")
