@@ -21,7 +21,7 @@ Public Class frmCapture
         PictureBox1.Refresh()
         ' GetSnap always closes this form in its Finally block, so the form closes as soon as the
         ' save dialog is dismissed, whatever the outcome.
-        GetSnap(2, eSnapMode.ToImage)
+        GetSnap(ScreenSnaperHelper.eSnapType.ActiveClientArea, eSnapMode.ToImage)
 
     End Sub
     ''' <summary>

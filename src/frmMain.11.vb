@@ -325,7 +325,7 @@ Partial Public Class frmMain
     Private Sub GlassButton5_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles GlassButton5.Click, CaptureImageToolStripMenuItem.Click
         Try
             Clipboard.Clear()
-            GetSnap(0, eSnapMode.ToApplication)
+            GetSnap(ScreenSnaperHelper.eSnapType.Desktop, eSnapMode.ToApplication)
 
             Dim captureForm As New frmCapture
             captureForm.ShowDialog()
