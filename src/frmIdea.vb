@@ -32,6 +32,7 @@ Public Class frmIdea
 
 #Region "Form Loading"
     Private Sub formManager_FormClosing(ByVal sender As System.Object, ByVal e As System.Windows.Forms.FormClosingEventArgs) Handles Me.FormClosing
+        If e.CloseReason = CloseReason.ApplicationExitCall OrElse e.CloseReason = CloseReason.WindowsShutDown Then Return
         e.Cancel = True
 
         Me.Hide()
