@@ -167,7 +167,7 @@ Public Class frmIdea
                 content = s.GetBuffer()
                 dr("imageLoc") = content
             Else
-                dr("imageLoc") = Nothing
+                dr("imageLoc") = DBNull.Value
             End If
 
             dr("idPrincipleDT") = idPrinciple
@@ -268,7 +268,7 @@ Public Class frmIdea
                 Dim imageStream As MemoryStream = New MemoryStream
                 Dim imageLoc As Byte() = Nothing
                 If PictureBox1.ImageLocation = My.Application.Info.DirectoryPath & "/resource/Files/zero.jpg" Then
-                    dt.Rows(ListBox1.SelectedIndex)("imageLoc") = Nothing
+                    dt.Rows(ListBox1.SelectedIndex)("imageLoc") = DBNull.Value
                 Else
 
                     Dim bm As Image = PictureBox1.Image
