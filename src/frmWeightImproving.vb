@@ -35,9 +35,7 @@ Public Class frmWeightImproving
                 End If
             Next
             weight_value_improving.Clear()
-            For Each w As Integer In newWeights
-                weight_value_improving.Add(w)
-            Next
+            weight_value_improving.AddRange(newWeights)
             Me.Close()
         Catch ex As Exception
             MsgBox(ex.Message, MsgBoxStyle.Information, "Matrix+")

@@ -37,9 +37,7 @@ Public Class frmWeightStopping
                 End If
             Next
             weight_value_stopping.Clear()
-            For Each w As Integer In newWeights
-                weight_value_stopping.Add(w)
-            Next
+            weight_value_stopping.AddRange(newWeights)
             Me.Close()
         Catch ex As Exception
             MsgBox(ex.Message, MsgBoxStyle.Information, "Matrix+")
