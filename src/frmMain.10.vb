@@ -100,9 +100,9 @@ Partial Public Class frmMain
     Private Sub MnuItemOpen_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles MnuItemOpen.Click
         Try
             Dim vString As String = Nothing
-            ' Opened is Static, so its value persists across calls. A value of 1 means the
-            ' improving field is next, 2 means the stopping field is next, and 3 triggers the
-            ' analysis and resets the counter to 1.
+            ' Opened is Static, so its value persists across calls; each file's fields start
+            ' from 1. A value of 1 means the improving field is next, 2 means the stopping field
+            ' is next, and 3 triggers the analysis and resets the counter to 1.
             Static Opened As Integer = 1
             Dim i As Integer
             Dim sArray() As String
@@ -165,6 +165,7 @@ Partial Public Class frmMain
                     ' selected at index 11. At i=3 with Opened=3, GlassButton1_Click runs on those
                     ' selections and Opened resets to 1. The empty text after the last pipe is
                     ' never parsed.
+                    Opened = 1
                     For i = 1 To strlen
                         If Opened = 1 Then
                             ' A line with exactly two fields, such as "-IT|1, 2, 5", holds a ready

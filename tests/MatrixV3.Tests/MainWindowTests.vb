@@ -160,6 +160,14 @@ Public Class MainWindowTests
                     Assert.Equal(0, Main.lstImproving.SelectedItems.Count)
                     Assert.False(Main.lblSuggestedPrinciples.Visible)
 
+                    ' A file that fails after its improving field must not shift the next file's fields.
+                    IO.File.WriteAllText(file, "|9|99|")
+                    Using dialogs As New Dialogs
+                        dialogs.FileName = file
+                        Main.MnuItemOpen.PerformClick()
+                        Assert.StartsWith("Failed to load the file due to", Assert.Single(dialogs.Messages))
+                    End Using
+                    IO.File.WriteAllText(file, "|9,10|12|")
                     Using dialogs As New Dialogs
                         dialogs.FileName = file
                         Main.MnuItemOpen.PerformClick()
