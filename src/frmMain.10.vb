@@ -438,6 +438,7 @@ Partial Public Class frmMain
                 ' m_PrintDocument_PrintPage through its Handles clause, so no AddHandler is needed
                 ' here, unlike in PreparePrintDocument.
                 m_PrintDocument = New PrintDocument
+                m_PrintDocument.PrinterSettings = PrintDialog1.PrinterSettings
                 m_PrintDocument.DefaultPageSettings.Landscape = True
                 m_PrintDocument.Print()
             End If
